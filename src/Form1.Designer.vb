@@ -101,7 +101,7 @@ Partial Class Form1
         'DlgFileOpen
         '
         Me.DlgFileOpen.DefaultExt = "dk4"
-        Me.DlgFileOpen.Filter = "存档文件(savdat?.dk4)|savedat?.dk4"
+        Me.DlgFileOpen.Filter = "存档文件(savdat?.dk4)|savdat?.dk4"
         Me.DlgFileOpen.Title = "请选择要编辑的存档文件："
         '
         'CmdOpenFile
