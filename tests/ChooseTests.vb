@@ -9,12 +9,11 @@ Public Class ChooseTests
             Dim Tmr As New Timer With {.Interval = 50}
             AddHandler Tmr.Tick, Sub()
                                      Dim Dlg As Object = Frm.DlgFileOpen
-                                     Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-                                     Dim Shown As Form = GetType(FileDialog).GetField("form", Flags).GetValue(Dlg)
+                                     Dim Shown As Form = GetType(FileDialog).GetField("form", Hidden).GetValue(Dlg)
                                      If Shown Is Nothing OrElse Not Shown.Visible Then Exit Sub
                                      Tmr.Stop()
-                                     CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dlg), ComboBox).Text = Path
-                                     CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dlg), Button).PerformClick()
+                                     CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(Dlg), ComboBox).Text = Path
+                                     CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(Dlg), Button).PerformClick()
                                  End Sub
             Tmr.Start()
             Frm.CmdSelFile.PerformClick()
@@ -22,7 +21,7 @@ Public Class ChooseTests
             Assert.Equal(Path, Frm.TxtFileName.Text)
 
             Frm.TxtFileName.Focus()
-            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Frm.TxtFileName, {New KeyPressEventArgs(Chr(13))})
+            GetType(Control).GetMethod("OnKeyPress", Hidden).Invoke(Frm.TxtFileName, {New KeyPressEventArgs(Chr(13))})
             Assert.Same(Frm.CmdOpenFile, Frm.ActiveControl)
         End Using
     End Sub

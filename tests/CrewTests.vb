@@ -29,7 +29,7 @@ Public Class CrewTests
             Frm.CmdSaveFile.PerformClick()
             Dim Saved() As Byte = IO.File.ReadAllBytes(Path)
             Assert.Equal(New Byte() {255, 1, 2, 3, 4, 5}, Saved.Skip(Rec + 2).Take(6))
-            Assert.Equal({300000, 7}, {Int32At(Saved, Rec + 8), Int32At(Saved, Rec + 12)})
+            Assert.Equal({300000, 7}, {BitConverter.ToInt32(Saved, Rec + 8), BitConverter.ToInt32(Saved, Rec + 12)})
             Assert.Equal(999, BitConverter.ToInt16(Saved, Rec + 16))
             Assert.Equal(New Byte() {6, 5, &HD1, &HD1, 77}, Saved.Skip(Rec + 18).Take(5))
 

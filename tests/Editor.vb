@@ -13,6 +13,11 @@ Module Editor
     Public ReadOnly Offsets As New Form1
 
     ''' <summary>
+    ''' Where the tests reach into Mono's forms: protected members and dialog internals.
+    ''' </summary>
+    Public Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
+    ''' <summary>
     ''' Writes a save whose protagonist is Major; Edit sets any other bytes first.
     ''' </summary>
     Function WriteSave(ByVal Major As Byte, Optional ByVal Edit As Action(Of Byte()) = Nothing) As String
@@ -46,7 +51,7 @@ Module Editor
         AddHandler Tmr.Tick, Sub()
                                  For Each Box As Form In Application.OpenForms
                                      If Box.GetType().Name = "MessageBoxForm" Then
-                                         Shown = Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)
+                                         Shown = Box.GetType().GetField("msgbox_text", Hidden).GetValue(Box)
                                          Tmr.Stop()
                                          Box.Close()
                                          Exit For
@@ -59,8 +64,11 @@ Module Editor
         Return Shown
     End Function
 
-    Function Int32At(ByVal Bytes() As Byte, ByVal Offset As Integer) As Integer
-        Return BitConverter.ToInt32(Bytes, Offset)
+    ''' <summary>
+    ''' The controls that Form1_Load disables and a good save enables.
+    ''' </summary>
+    Function EditControls(ByVal Frm As Form1) As Control()
+        Return {Frm.CmdSaveFile, Frm.CmdEdtMoney, Frm.CmdShowMap, Frm.CmdModiShip, Frm.CmdAddMem, Frm.CmbMember, Frm.CmbShiLi}
     End Function
 
 End Module

@@ -8,7 +8,7 @@ Public Class FactionAndMapTests
             Assert.Equal("4321", Frm.TxtMoney.Text)
             Frm.TxtMoney.Text = "1000000001"
             Frm.CmdEdtMoney.PerformClick()
-            Assert.Equal(1000000001, Int32At(IO.File.ReadAllBytes(Path), Offsets.MoneyAdd(7)))
+            Assert.Equal(1000000001, BitConverter.ToInt32(IO.File.ReadAllBytes(Path), Offsets.MoneyAdd(7)))
 
             Dim Before() As Byte = IO.File.ReadAllBytes(Path)
             Frm.TxtMoney.Text = "1000000002"
