@@ -180,7 +180,9 @@ Public Class Form1
                 ' which rereads the money.
                 CmbShiLi.SelectedIndex = MajorIdx
                 ' MajorIdxToCmbIdx returns 255 for an index outside its table, and SelectedIndex
-                ' accepts only -1 to 38.
+                ' accepts only -1 to 38. An index that is already selected fires no change event,
+                ' so the handler is called for it here.
+                If CmbMember.SelectedIndex = MajorIdxToCmbIdx(MajorIdx) Then CmbMember_SelectedIndexChanged(CmbMember, EventArgs.Empty)
                 CmbMember.SelectedIndex = MajorIdxToCmbIdx(MajorIdx)
             End If
         End If
@@ -237,17 +239,17 @@ Public Class Form1
         Dim NowSiLi As Byte = CmbMember.SelectedIndex
         ' CmbMember lists the protagonists in a different order than MajorIdx: 1 and 2 are
         ' swapped, and 4, 5, 6 map to 20, 13, 21. This is the same mapping as MajorIdxToCmbIdx.
-        ' Only AttrAdd entries 0 to 6 can be replaced, so slots 7 to 38 used by GetMemStat and
-        ' AddMem keep their offsets.
+        ' AttrAdd itself is left as it is, so the next save's protagonist finds it unchanged.
+        ' SaveMemAttr writes to CurAttrAdd, so it saves to whichever member was selected last.
         If (NowSiLi = 0 And MajorIdx = 0) Or (NowSiLi = 1 And MajorIdx = 2) Or _
            (NowSiLi = 2 And MajorIdx = 1) Or (NowSiLi = 3 And MajorIdx = 3) Or _
            (NowSiLi = 4 And MajorIdx = 20) Or (NowSiLi = 5 And MajorIdx = 13) Or _
            (NowSiLi = 6 And MajorIdx = 21) Then
             '当前人物和主角相同，属性表的头35字节与其他海员不同，特殊处理
-            AttrAdd(NowSiLi) = MajorAdd
+            CurAttrAdd = MajorAdd
+        Else
+            CurAttrAdd = AttrAdd(NowSiLi)
         End If
-        ' SaveMemAttr writes to CurAttrAdd, so it saves to whichever member was selected last.
-        CurAttrAdd = AttrAdd(NowSiLi)
         ReadMemAttr(CurAttrAdd)
     End Sub
     '读入指定存档文件的当前人物的属性信息

@@ -40,6 +40,27 @@ Public Class CrewTests
     End Sub
 
     <Fact>
+    Public Sub ASecondSaveShowsItsOwnRecords()
+        Dim First As String = WriteSave(1, Sub(B) B(Form1.MajorAdd + 2) = 61)
+        Dim Second As String = WriteSave(0, Sub(B)
+                                                B(Form1.MajorAdd + 2) = 62
+                                                B(Offsets.AttrAdd(2) + 2) = 99
+                                            End Sub)
+        Using Frm As Form1 = OpenSave(First)
+            Frm.TxtFileName.Text = Second
+            Frm.CmdOpenFile.PerformClick()
+            Assert.Equal("62", Frm.TxtTiLi.Text)
+            ' 丽璐 is no longer the protagonist, so item 2 is her own record again.
+            Frm.CmbMember.SelectedIndex = 2
+            Assert.Equal("99", Frm.TxtTiLi.Text)
+            ' The first save selects item 2 as well, which is already selected.
+            Frm.TxtFileName.Text = First
+            Frm.CmdOpenFile.PerformClick()
+            Assert.Equal("61", Frm.TxtTiLi.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnAttributeOutOfRangeIsNotSaved()
         Dim Path As String = WriteSave(3)
         Using Frm As Form1 = OpenSave(Path)
