@@ -307,7 +307,7 @@ Public Class Form1
     Private Sub SaveMemAttr()
         Dim xx As Integer = FreeFile()
         ' Val returns a Double. Converting it to Short rounds, and text beyond -32768 to 32767
-        ' raises OverflowException before the range check runs.
+        ' raises OverflowException before the range check runs; CmdSaveFile_Click reports it.
         Dim TiLi As Short = Val(TxtTiLi.Text)
         Dim MinJie As Short = Val(TxtMinJie.Text)
         Dim MeiLi As Short = Val(TxtMeiLi.Text)
@@ -357,7 +357,11 @@ Public Class Form1
         FileClose(xx)
     End Sub
     Private Sub CmdSaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSaveFile.Click
-        SaveMemAttr()
+        Try
+            SaveMemAttr()
+        Catch ex As OverflowException
+            MsgBox("人物属性值越界！")
+        End Try
     End Sub
 #End Region
 
@@ -369,7 +373,7 @@ Public Class Form1
         Dim NumMoney As Integer = Val(TxtMoney.Text)
 
         ' Accepted range is 0 to 1,000,000,001. Text beyond the Integer range raises
-        ' OverflowException on the Val conversion first.
+        ' OverflowException on the Val conversion first; CmdEdtMoney_Click reports it.
         If NumMoney < 0 Or NumMoney > 1000000001 Then
             MsgBox("你太贪了！")
             FileClose(xx)
@@ -389,7 +393,11 @@ Public Class Form1
         FileClose(xx)
     End Sub
     Private Sub CmdEdtMoney_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEdtMoney.Click
-        ModiMoney()
+        Try
+            ModiMoney()
+        Catch ex As OverflowException
+            MsgBox("你太贪了！")
+        End Try
     End Sub
 
 #End Region
