@@ -576,6 +576,10 @@ Public Class Form1
             ' record. Member(0) is unused.
             FileGet(xx, Member(Idx), AttrAdd(6 + Idx) + 1)
         Next Idx
+        ' The dialog is shown again for each save, so the ticks of the last one are cleared first.
+        For Each Box As CheckBox In Frm3Obj.Controls.OfType(Of CheckBox)()
+            Box.Checked = False
+        Next
         If Member(1) = MajorIdx Then Frm3Obj.CheckBox1.Checked = True
         If Member(2) = MajorIdx Then Frm3Obj.CheckBox2.Checked = True
         If Member(3) = MajorIdx Then Frm3Obj.CheckBox3.Checked = True

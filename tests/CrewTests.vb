@@ -88,6 +88,11 @@ Public Class CrewTests
                 Box(5).Checked = False
                 Dlg.CmdSubmit.PerformClick()
                 Assert.False(Dlg.Visible)
+                ' Another save's crew replaces these ticks.
+                Frm.TxtFileName.Text = WriteSave(20, Sub(B) B(Offsets.AttrAdd(6 + 7)) = 20)
+                Frm.CmdOpenFile.PerformClick()
+                CloseMsgBox(AddressOf Frm.CmdAddMem.PerformClick)
+                Assert.Equal({7}, Enumerable.Range(1, 32).Where(Function(N) Box(N).Checked))
             End Using
             Dim Saved() As Byte = IO.File.ReadAllBytes(Path)
             For N = 1 To 32
