@@ -129,7 +129,7 @@ Public Class Form1
 
 #Region "导入数据函数"
     Private Sub FileVerify()
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         ' FileGet on a String reads as many characters as the variable already holds, so these 16
         ' spaces make it read exactly the 16-character header.
         Dim StrHead As String = "                "
@@ -151,14 +151,14 @@ Public Class Form1
                 MsgBox("指定的文件不存在！")
                 Exit Sub
             End Try
-            FileOpen(xx, TxtFileName.Text, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+            FileOpen(FileNo, TxtFileName.Text, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
 
-            FileGet(xx, StrHead, 1, )
+            FileGet(FileNo, StrHead, 1, )
             ' Position 17 is the two bytes right after the 16-byte header; they must read as 0.
-            FileGet(xx, IntHead, 17)
+            FileGet(FileNo, IntHead, 17)
             If (StrHead <> StdFileHeader) Or Not (IntHead = StdFileHeaderMsk) Then
                 MsgBox("存档文件非法！")
-                FileClose(xx)
+                FileClose(FileNo)
                 TxtFileName.Text = ""
                 DlgFileOpen.FileName = ""
                 Exit Sub
@@ -166,8 +166,8 @@ Public Class Form1
                 ' OpenedFile must be set before the SelectedIndex assignments below, because their
                 ' change handlers reopen OpenedFile.
                 OpenedFile = TxtFileName.Text
-                GetFileInfo(xx)
-                FileClose(xx)
+                GetFileInfo(FileNo)
+                FileClose(FileNo)
                 CmbMember.Enabled = True
                 CmbShiLi.Enabled = True
                 CmdSaveFile.Enabled = True
@@ -194,15 +194,15 @@ Public Class Form1
 #End Region
 
 #Region "修改海员属性事件处理"
-    Private Sub GetFileInfo(ByVal fileno As Byte)
+    Private Sub GetFileInfo(ByVal FileNo As Byte)
         Dim Lvl As Byte = &HFF
         Dim NoSav As Byte = &HFF
         Dim NumMoney As Integer = &H7FFFFFFF
 
-        FileGet(fileno, MajorIdx, (MajorAdd + 1))
-        FileGet(fileno, NoSav, SavNoAdd + 1)
-        FileGet(fileno, Lvl, LevelAdd + 1)
-        FileGet(fileno, NumMoney, MoneyAdd(MajorIdx) + 1)
+        FileGet(FileNo, MajorIdx, (MajorAdd + 1))
+        FileGet(FileNo, NoSav, SavNoAdd + 1)
+        FileGet(FileNo, Lvl, LevelAdd + 1)
+        FileGet(FileNo, NumMoney, MoneyAdd(MajorIdx) + 1)
         ' Maps the stored byte to a slot number: 205 shows as 5, 112 as 12, and 7 stays 7.
         If NoSav > 199 Then
             NoSav = NoSav - 200
@@ -254,30 +254,30 @@ Public Class Form1
     End Sub
     '读入指定存档文件的当前人物的属性信息
     Private Sub ReadMemAttr(ByVal Add As Short)
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         Dim TiLi As Byte = 0, MinJie As Byte = 0, MeiLi As Byte = 0, ZhiLi As Byte = 0
         Dim Exp1 As Integer = 0, Exp2 As Integer = 0, CurMing As Short = 0
         Dim JingShen As Byte = 0, Yunqi As Byte = 0, XinQing As Byte = 0, HealthIdx As Byte = 0, EquipIndx As Byte = 0
         Dim TmpByt1 As Byte = 0, TmpByt2 As Byte = 0
 
-        FileOpen(xx, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+        FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
         ' Offsets relative to Add are single bytes at +2 to +7, 4-byte Integers at +8 and +12, a
         ' Short at +16, and bytes at +18 to +21. The +1 turns a zero-based offset into FileGet's
         ' one-based position.
-        FileGet(xx, TiLi, Add + 1 + 2)       '体力
-        FileGet(xx, MinJie, Add + 1 + 3)     '敏捷
-        FileGet(xx, MeiLi, Add + 1 + 4)      '魅力
-        FileGet(xx, ZhiLi, Add + 1 + 5)      '智力
-        FileGet(xx, JingShen, Add + 1 + 6)   '精神
-        FileGet(xx, Yunqi, Add + 1 + 7)      '运气
-        FileGet(xx, Exp1, Add + 1 + 8)      '经验值一
-        FileGet(xx, Exp2, Add + 1 + 12)     '经验值二
-        FileGet(xx, CurMing, Add + 1 + 16)     '当前生命值
-        FileGet(xx, HealthIdx, Add + 1 + 18)     '健康状况
-        FileGet(xx, XinQing, Add + 1 + 19)     '心情
-        FileGet(xx, TmpByt1, Add + 1 + 20)
-        FileGet(xx, TmpByt2, Add + 1 + 21)
-        FileClose(xx)
+        FileGet(FileNo, TiLi, Add + 1 + 2)       '体力
+        FileGet(FileNo, MinJie, Add + 1 + 3)     '敏捷
+        FileGet(FileNo, MeiLi, Add + 1 + 4)      '魅力
+        FileGet(FileNo, ZhiLi, Add + 1 + 5)      '智力
+        FileGet(FileNo, JingShen, Add + 1 + 6)   '精神
+        FileGet(FileNo, Yunqi, Add + 1 + 7)      '运气
+        FileGet(FileNo, Exp1, Add + 1 + 8)      '经验值一
+        FileGet(FileNo, Exp2, Add + 1 + 12)     '经验值二
+        FileGet(FileNo, CurMing, Add + 1 + 16)     '当前生命值
+        FileGet(FileNo, HealthIdx, Add + 1 + 18)     '健康状况
+        FileGet(FileNo, XinQing, Add + 1 + 19)     '心情
+        FileGet(FileNo, TmpByt1, Add + 1 + 20)
+        FileGet(FileNo, TmpByt2, Add + 1 + 21)
+        FileClose(FileNo)
         ' Only the exact pair 0x30, 0x48 maps to index 0. Any other pair shows as 1, and saving
         ' with 1 replaces it with 0xD1, 0xD1.
         If TmpByt1 <> 48 Or TmpByt2 <> 72 Then  '0x30,0x48代表装备刀和甲，均未装备（226-240刀），
@@ -305,7 +305,7 @@ Public Class Form1
     '如果要放置变量或以前 已放置的固定长度字符串字段以外的任何东西，其后面都必须跟上定长字符串对象。例如，
     '不能将可变长度字符串存储到不是固定大小的元素 中。
     Private Sub SaveMemAttr()
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         ' Val returns a Double. Converting it to Short rounds, and text beyond -32768 to 32767
         ' raises OverflowException before the range check runs; CmdSaveFile_Click reports it.
         Dim TiLi As Short = Val(TxtTiLi.Text)
@@ -326,7 +326,7 @@ Public Class Form1
         (ZhiLi < 0) Or (ZhiLi > 255) Or (JingShen < 0) Or (JingShen > 255) Or (Yunqi < 0) Or (Yunqi > 255) Or _
         (Exp1 < 0) Or (Exp1 > 300000) Or (Exp2 < 0) Or (Exp2 > 300000) Or (CurMing < 0) Or (CurMing > 999) Then
             MsgBox("人物属性值越界！")
-            FileClose(xx)
+            FileClose(FileNo)
             Exit Sub
         End If
         If CmbEquip.SelectedIndex = 0 Then      '装备刀和甲，设置值；否则均不装备
@@ -336,25 +336,25 @@ Public Class Form1
             TmpByt1 = &HD1
             TmpByt2 = &HD1
         End If
-        FileOpen(xx, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+        FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
         ' These fields are Short, so each FilePut writes two bytes, low byte first. For values 0
         ' to 255 the high byte is 0 and lands on the next field's offset, where the following
         ' write overwrites it. The writes must therefore stay in ascending offset order; XinQing's
         ' high byte at +20 is covered by TmpByt1.
-        FilePut(xx, TiLi, CurAttrAdd + 1 + 2)       '体力
-        FilePut(xx, MinJie, CurAttrAdd + 1 + 3)     '敏捷
-        FilePut(xx, MeiLi, CurAttrAdd + 1 + 4)      '魅力
-        FilePut(xx, ZhiLi, CurAttrAdd + 1 + 5)      '智力
-        FilePut(xx, JingShen, CurAttrAdd + 1 + 6)   '精神
-        FilePut(xx, Yunqi, CurAttrAdd + 1 + 7)      '运气
-        FilePut(xx, Exp1, CurAttrAdd + 1 + 8)      '经验值一
-        FilePut(xx, Exp2, CurAttrAdd + 1 + 12)     '经验值二
-        FilePut(xx, CurMing, CurAttrAdd + 1 + 16)     '当前生命值
-        FilePut(xx, HealthIdx, CurAttrAdd + 1 + 18)     '健康状况
-        FilePut(xx, XinQing, CurAttrAdd + 1 + 19)       '心情
-        FilePut(xx, TmpByt1, CurAttrAdd + 1 + 20)
-        FilePut(xx, TmpByt2, CurAttrAdd + 1 + 21)
-        FileClose(xx)
+        FilePut(FileNo, TiLi, CurAttrAdd + 1 + 2)       '体力
+        FilePut(FileNo, MinJie, CurAttrAdd + 1 + 3)     '敏捷
+        FilePut(FileNo, MeiLi, CurAttrAdd + 1 + 4)      '魅力
+        FilePut(FileNo, ZhiLi, CurAttrAdd + 1 + 5)      '智力
+        FilePut(FileNo, JingShen, CurAttrAdd + 1 + 6)   '精神
+        FilePut(FileNo, Yunqi, CurAttrAdd + 1 + 7)      '运气
+        FilePut(FileNo, Exp1, CurAttrAdd + 1 + 8)      '经验值一
+        FilePut(FileNo, Exp2, CurAttrAdd + 1 + 12)     '经验值二
+        FilePut(FileNo, CurMing, CurAttrAdd + 1 + 16)     '当前生命值
+        FilePut(FileNo, HealthIdx, CurAttrAdd + 1 + 18)     '健康状况
+        FilePut(FileNo, XinQing, CurAttrAdd + 1 + 19)       '心情
+        FilePut(FileNo, TmpByt1, CurAttrAdd + 1 + 20)
+        FilePut(FileNo, TmpByt2, CurAttrAdd + 1 + 21)
+        FileClose(FileNo)
     End Sub
     Private Sub CmdSaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSaveFile.Click
         Try
@@ -369,28 +369,28 @@ Public Class Form1
 #Region "修改持有金币"
 
     Private Sub ModiMoney()
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         Dim NumMoney As Integer = Val(TxtMoney.Text)
 
         ' Accepted range is 0 to 1,000,000,001. Text beyond the Integer range raises
         ' OverflowException on the Val conversion first; CmdEdtMoney_Click reports it.
         If NumMoney < 0 Or NumMoney > 1000000001 Then
             MsgBox("你太贪了！")
-            FileClose(xx)
+            FileClose(FileNo)
             Exit Sub
         End If
-        FileOpen(xx, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
-        FilePut(xx, NumMoney, MoneyAdd(CmbShiLi.SelectedIndex) + 1)
-        FileClose(xx)
+        FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+        FilePut(FileNo, NumMoney, MoneyAdd(CmbShiLi.SelectedIndex) + 1)
+        FileClose(FileNo)
     End Sub
 
     Private Sub CmbShiLi_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbShiLi.SelectedIndexChanged
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         Dim NumMoney As Integer = 0
-        FileOpen(xx, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
-        FileGet(xx, NumMoney, MoneyAdd(CmbShiLi.SelectedIndex) + 1)
+        FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+        FileGet(FileNo, NumMoney, MoneyAdd(CmbShiLi.SelectedIndex) + 1)
         TxtMoney.Text = NumMoney.ToString
-        FileClose(xx)
+        FileClose(FileNo)
     End Sub
     Private Sub CmdEdtMoney_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEdtMoney.Click
         Try
@@ -403,12 +403,12 @@ Public Class Form1
 #End Region
 
     Private Sub CmdShowMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdShowMap.Click
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         ' &HFFFFFF written as a 4-byte Integer puts FF FF FF 00 at MapAdd through MapAdd + 3.
         Dim GetMap As Integer = &HFFFFFF
-        FileOpen(xx, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
-        FilePut(xx, GetMap, MapAdd + 1)
-        FileClose(xx)
+        FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+        FilePut(FileNo, GetMap, MapAdd + 1)
+        FileClose(FileNo)
         MsgBox("世界地图打开成功！")
     End Sub
 
@@ -425,10 +425,10 @@ Public Class Form1
 
     End Sub
     Private Sub InitCabin(ByRef Form2Obj As Form2)
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
 
-        FileOpen(xx, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
-        FileGet(xx, Cabin, CabinAdd + 1)
+        FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+        FileGet(FileNo, Cabin, CabinAdd + 1)
         Form2Obj.Txt01.Text = CStr(Cabin(0))
         Form2Obj.Txt02.Text = CStr(Cabin(1))
         Form2Obj.Txt03.Text = CStr(Cabin(2))
@@ -460,20 +460,20 @@ Public Class Form1
         Form2Obj.Txt29.Text = CStr(Cabin(28))
         Form2Obj.Txt30.Text = CStr(Cabin(29))
         Form2Obj.Txt31.Text = CStr(Cabin(30))
-        FileClose(xx)
+        FileClose(FileNo)
     End Sub
     Public Sub SaveCabin(ByVal FileName As String)
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         Dim Idx As Byte = 0
         Dim ShipTBL1() As Byte = {&H21, &H5, &H5, &H5, &HFC}
         Dim ShipTBL2() As Byte = {&H5, &H1, &HFF}
         If FileName <> "" Then
-            FileOpen(xx, FileName, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+            FileOpen(FileNo, FileName, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
             ' &H5ECD is 24269, i.e. MainShipAdd + 1, so these 5 bytes start at the flagship
             ' record. &H5EF2 is 24306, i.e. CabinAdd + 31 + 1, the bytes directly after the 31
             ' cabin bytes.
-            FilePut(xx, ShipTBL1, &H5ECD)    '修复使用修改过的船移动到其他地点时出现的错乱
-            FilePut(xx, ShipTBL2, &H5EF2)
+            FilePut(FileNo, ShipTBL1, &H5ECD)    '修复使用修改过的船移动到其他地点时出现的错乱
+            FilePut(FileNo, ShipTBL2, &H5EF2)
             For Idx = 0 To 30
                 ' Cabin is Byte, so only the upper bound can apply: any value above 24 is saved as
                 ' 24.
@@ -481,50 +481,50 @@ Public Class Form1
                     Cabin(Idx) = 24
                 End If
                 ' 24275 + Idx is CabinAdd + 1 + Idx, the same range InitCabin reads.
-                FilePut(xx, Cabin(Idx), 24275 + Idx)
+                FilePut(FileNo, Cabin(Idx), 24275 + Idx)
             Next Idx
-            FileClose(xx)
+            FileClose(FileNo)
         Else
             MsgBox("打开文件失败！")
             Exit Sub
         End If
     End Sub
     Private Sub SetOthShipCabin()
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         Dim Idx As Byte = 0
         Dim FilePos As Short = 32767
         Dim Cdata As Byte = 0
         Dim Cabin As Byte = 0
-        FileOpen(xx, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+        FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
         For Idx = 0 To 3
             If MajorIdx = 13 Then   '如果主角是伍丁，则用不同的地址表
                 FilePos = WuDingShipAdd(Idx)
             Else
                 FilePos = OthShipAdd(Idx)
             End If
-            FileGet(xx, Cdata, FilePos + 1)        '先检查此地址的数据是否为有效读数
+            FileGet(FileNo, Cdata, FilePos + 1)        '先检查此地址的数据是否为有效读数
             ' A ship whose first byte is 40 is left untouched.
             If Cdata <> 40 Then
                 ' The 40-byte template is written first, then the byte at +38 is replaced per ship
                 ' (0, 4, 5, 6). Swapping the order would leave the template's 13 there.
-                FilePut(xx, OthShipCabin, FilePos + 1)
+                FilePut(FileNo, OthShipCabin, FilePos + 1)
                 Select Case Idx
                     Case 0
                         Cabin = 0
-                        FilePut(xx, Cabin, FilePos + 1 + 38)
+                        FilePut(FileNo, Cabin, FilePos + 1 + 38)
                     Case 1
                         Cabin = 4
-                        FilePut(xx, Cabin, FilePos + 1 + 38)
+                        FilePut(FileNo, Cabin, FilePos + 1 + 38)
                     Case 2
                         Cabin = 5
-                        FilePut(xx, Cabin, FilePos + 1 + 38)
+                        FilePut(FileNo, Cabin, FilePos + 1 + 38)
                     Case 3
                         Cabin = 6
-                        FilePut(xx, Cabin, FilePos + 1 + 38)
+                        FilePut(FileNo, Cabin, FilePos + 1 + 38)
                 End Select
             End If
         Next Idx
-        ' FileClose with no argument closes every file opened with FileOpen, not only xx.
+        ' FileClose with no argument closes every file opened with FileOpen, not only FileNo.
         FileClose()
     End Sub
 
@@ -568,13 +568,13 @@ Public Class Form1
     End Sub
     '遍历海员列表，发现主角信息，勾选主角拥有的海员
     Private Sub GetMemStat(ByRef Frm3Obj As Form3)
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         Dim Idx As Byte = 0
-        FileOpen(xx, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+        FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
         For Idx = 1 To 32
             ' Member(1) to Member(32) come from AttrAdd(7) to AttrAdd(38), the first byte of each
             ' record. Member(0) is unused.
-            FileGet(xx, Member(Idx), AttrAdd(6 + Idx) + 1)
+            FileGet(FileNo, Member(Idx), AttrAdd(6 + Idx) + 1)
         Next Idx
         ' The dialog is shown again for each save, so the ticks of the last one are cleared first.
         For Each Box As CheckBox In Frm3Obj.Controls.OfType(Of CheckBox)()
@@ -612,26 +612,26 @@ Public Class Form1
         If Member(30) = MajorIdx Then Frm3Obj.CheckBox30.Checked = True
         If Member(31) = MajorIdx Then Frm3Obj.CheckBox31.Checked = True
         If Member(32) = MajorIdx Then Frm3Obj.CheckBox32.Checked = True
-        FileClose(xx)
+        FileClose(FileNo)
     End Sub
 
     Public Sub AddMem(ByVal FileName As String)
-        Dim xx As Integer = FreeFile()
+        Dim FileNo As Integer = FreeFile()
         Dim Idx As Byte = 0
         If FileName <> "" Then
-            FileOpen(xx, FileName, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
+            FileOpen(FileNo, FileName, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
             ' MajorIdx is read again from the file being written.
-            FileGet(xx, MajorIdx, MajorAdd + 1)
+            FileGet(FileNo, MajorIdx, MajorAdd + 1)
             For Idx = 1 To 32
                 ' Every slot 1 to 32 is rewritten. A 255 in Member writes the protagonist index,
                 ' and any other value writes 0x1A.
                 If Member(Idx) = 255 Then
-                    FilePut(xx, MajorIdx, AttrAdd(6 + Idx) + 1)
+                    FilePut(FileNo, MajorIdx, AttrAdd(6 + Idx) + 1)
                 Else
-                    FilePut(xx, CByte(&H1A), AttrAdd(6 + Idx) + 1)
+                    FilePut(FileNo, CByte(&H1A), AttrAdd(6 + Idx) + 1)
                 End If
             Next Idx
-            FileClose(xx)
+            FileClose(FileNo)
         Else
             MsgBox("打开文件失败！")
             Exit Sub
