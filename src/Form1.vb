@@ -93,23 +93,23 @@ Public Class Form1
 
     End Sub
     Private Sub GetGameDir()
-        Dim VTRST1, VTRST2, VTRST3 As Microsoft.Win32.RegistryKey
-        Dim STRST As String = ""
+        Dim GameKey, UninstallKey As Microsoft.Win32.RegistryKey
+        Dim GameDir As String = ""
         ' Only the final key is tested for Nothing; each parent key in this chain is assumed to
         ' exist.
-        VTRST3 = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE").OpenSubKey("MicroSoft").OpenSubKey("Windows").OpenSubKey("CurrentVersion").OpenSubKey("Uninstall")
-        VTRST1 = VTRST3.OpenSubKey("KOUKAI4PK")
-        If VTRST1 Is Nothing Then
+        UninstallKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE").OpenSubKey("MicroSoft").OpenSubKey("Windows").OpenSubKey("CurrentVersion").OpenSubKey("Uninstall")
+        GameKey = UninstallKey.OpenSubKey("KOUKAI4PK")
+        If GameKey Is Nothing Then
             Exit Sub
         Else
             ' A missing value comes back as Nothing, which VB compares equal to "", so the block
             ' is skipped.
-            STRST = VTRST1.GetValue("UninstallString")
-            If STRST <> "" Then
-                STRST = StrReverse(Mid(STRST, 1, (InStr(STRST, "*", CompareMethod.Binary))))
-                STRST = StrReverse(Mid(STRST, InStr(STRST, "\", CompareMethod.Binary) + 1, Len(STRST)))
-                TxtFileName.Text = STRST
-                DlgFileOpen.InitialDirectory = STRST
+            GameDir = GameKey.GetValue("UninstallString")
+            If GameDir <> "" Then
+                GameDir = StrReverse(Mid(GameDir, 1, (InStr(GameDir, "*", CompareMethod.Binary))))
+                GameDir = StrReverse(Mid(GameDir, InStr(GameDir, "\", CompareMethod.Binary) + 1, Len(GameDir)))
+                TxtFileName.Text = GameDir
+                DlgFileOpen.InitialDirectory = GameDir
             End If
         End If
     End Sub
@@ -214,26 +214,26 @@ Public Class Form1
     End Sub
     '获得游戏主角名
     Private Function GetMajorName(ByVal MajorIdx As Byte) As String
-        Dim STRST As String = ""
+        Dim MajorName As String = ""
         Select Case MajorIdx
             Case 0
-                STRST = "拉斐尔  "
+                MajorName = "拉斐尔  "
             Case 1
-                STRST = "丽璐    "
+                MajorName = "丽璐    "
             Case 2
-                STRST = "赫德拉姆"
+                MajorName = "赫德拉姆"
             Case 3
-                STRST = "李华梅  "
+                MajorName = "李华梅  "
             Case 13
-                STRST = "伍丁    "
+                MajorName = "伍丁    "
             Case 20
-                STRST = "杏太郎  "
+                MajorName = "杏太郎  "
             Case 21
-                STRST = "蒂雅    "
+                MajorName = "蒂雅    "
             Case Else
-                STRST = "Err Name"
+                MajorName = "Err Name"
         End Select
-        GetMajorName = STRST
+        GetMajorName = MajorName
     End Function
     Private Sub CmbMember_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbMember.SelectedIndexChanged
         Dim NowSiLi As Byte = CmbMember.SelectedIndex
