@@ -236,19 +236,19 @@ Public Class Form1
         GetMajorName = MajorName
     End Function
     Private Sub CmbMember_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbMember.SelectedIndexChanged
-        Dim NowSiLi As Byte = CmbMember.SelectedIndex
+        Dim NowMember As Byte = CmbMember.SelectedIndex
         ' CmbMember lists the protagonists in a different order than MajorIdx: 1 and 2 are
         ' swapped, and 4, 5, 6 map to 20, 13, 21. This is the same mapping as MajorIdxToCmbIdx.
         ' AttrAdd itself is left as it is, so the next save's protagonist finds it unchanged.
         ' SaveMemAttr writes to CurAttrAdd, so it saves to whichever member was selected last.
-        If (NowSiLi = 0 And MajorIdx = 0) Or (NowSiLi = 1 And MajorIdx = 2) Or _
-           (NowSiLi = 2 And MajorIdx = 1) Or (NowSiLi = 3 And MajorIdx = 3) Or _
-           (NowSiLi = 4 And MajorIdx = 20) Or (NowSiLi = 5 And MajorIdx = 13) Or _
-           (NowSiLi = 6 And MajorIdx = 21) Then
+        If (NowMember = 0 And MajorIdx = 0) Or (NowMember = 1 And MajorIdx = 2) Or _
+           (NowMember = 2 And MajorIdx = 1) Or (NowMember = 3 And MajorIdx = 3) Or _
+           (NowMember = 4 And MajorIdx = 20) Or (NowMember = 5 And MajorIdx = 13) Or _
+           (NowMember = 6 And MajorIdx = 21) Then
             '当前人物和主角相同，属性表的头35字节与其他海员不同，特殊处理
             CurAttrAdd = MajorAdd
         Else
-            CurAttrAdd = AttrAdd(NowSiLi)
+            CurAttrAdd = AttrAdd(NowMember)
         End If
         ReadMemAttr(CurAttrAdd)
     End Sub
@@ -258,7 +258,7 @@ Public Class Form1
         Dim TiLi As Byte = 0, MinJie As Byte = 0, MeiLi As Byte = 0, ZhiLi As Byte = 0
         Dim Exp1 As Integer = 0, Exp2 As Integer = 0, CurMing As Short = 0
         Dim JingShen As Byte = 0, Yunqi As Byte = 0, XinQing As Byte = 0, HealthIdx As Byte = 0, EquipIndx As Byte = 0
-        Dim TmpByt1 As Byte = 0, TmpByt2 As Byte = 0
+        Dim EquipByt1 As Byte = 0, EquipByt2 As Byte = 0
 
         FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
         ' Offsets relative to Add are single bytes at +2 to +7, 4-byte Integers at +8 and +12, a
@@ -275,12 +275,12 @@ Public Class Form1
         FileGet(FileNo, CurMing, Add + 1 + 16)     '当前生命值
         FileGet(FileNo, HealthIdx, Add + 1 + 18)     '健康状况
         FileGet(FileNo, XinQing, Add + 1 + 19)     '心情
-        FileGet(FileNo, TmpByt1, Add + 1 + 20)
-        FileGet(FileNo, TmpByt2, Add + 1 + 21)
+        FileGet(FileNo, EquipByt1, Add + 1 + 20)
+        FileGet(FileNo, EquipByt2, Add + 1 + 21)
         FileClose(FileNo)
         ' Only the exact pair 0x30, 0x48 maps to index 0. Any other pair shows as 1, and saving
         ' with 1 replaces it with 0xD1, 0xD1.
-        If TmpByt1 <> 48 Or TmpByt2 <> 72 Then  '0x30,0x48代表装备刀和甲，均未装备（226-240刀），
+        If EquipByt1 <> 48 Or EquipByt2 <> 72 Then  '0x30,0x48代表装备刀和甲，均未装备（226-240刀），
             EquipIndx = 1
             '0xD1 D1 0x31 48   此时无刀，甲为 0x31 31, 0x31 30，0x31 38表示不同的甲
         End If
@@ -319,8 +319,8 @@ Public Class Form1
         Dim CurMing As Short = Val(TxtCurMing.Text)
         Dim HealthIdx As Short = CmbHealth.SelectedIndex
         Dim XinQing As Short = CmbXinQing.SelectedIndex
-        Dim TmpByt1 As Byte
-        Dim TmpByt2 As Byte
+        Dim EquipByt1 As Byte
+        Dim EquipByt2 As Byte
 
         If (TiLi < 0) Or (TiLi > 255) Or (MinJie < 0) Or (MinJie > 255) Or (MeiLi < 0) Or (MeiLi > 255) Or _
         (ZhiLi < 0) Or (ZhiLi > 255) Or (JingShen < 0) Or (JingShen > 255) Or (Yunqi < 0) Or (Yunqi > 255) Or _
@@ -330,17 +330,17 @@ Public Class Form1
             Exit Sub
         End If
         If CmbEquip.SelectedIndex = 0 Then      '装备刀和甲，设置值；否则均不装备
-            TmpByt1 = &H30
-            TmpByt2 = &H48
+            EquipByt1 = &H30
+            EquipByt2 = &H48
         Else
-            TmpByt1 = &HD1
-            TmpByt2 = &HD1
+            EquipByt1 = &HD1
+            EquipByt2 = &HD1
         End If
         FileOpen(FileNo, OpenedFile, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
         ' These fields are Short, so each FilePut writes two bytes, low byte first. For values 0
         ' to 255 the high byte is 0 and lands on the next field's offset, where the following
         ' write overwrites it. The writes must therefore stay in ascending offset order; XinQing's
-        ' high byte at +20 is covered by TmpByt1.
+        ' high byte at +20 is covered by EquipByt1.
         FilePut(FileNo, TiLi, CurAttrAdd + 1 + 2)       '体力
         FilePut(FileNo, MinJie, CurAttrAdd + 1 + 3)     '敏捷
         FilePut(FileNo, MeiLi, CurAttrAdd + 1 + 4)      '魅力
@@ -352,8 +352,8 @@ Public Class Form1
         FilePut(FileNo, CurMing, CurAttrAdd + 1 + 16)     '当前生命值
         FilePut(FileNo, HealthIdx, CurAttrAdd + 1 + 18)     '健康状况
         FilePut(FileNo, XinQing, CurAttrAdd + 1 + 19)       '心情
-        FilePut(FileNo, TmpByt1, CurAttrAdd + 1 + 20)
-        FilePut(FileNo, TmpByt2, CurAttrAdd + 1 + 21)
+        FilePut(FileNo, EquipByt1, CurAttrAdd + 1 + 20)
+        FilePut(FileNo, EquipByt2, CurAttrAdd + 1 + 21)
         FileClose(FileNo)
     End Sub
     Private Sub CmdSaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSaveFile.Click
@@ -538,24 +538,24 @@ Public Class Form1
     End Sub
     '将游戏主角名索引转换为海员列表中的Combox选择索引
     Private Function MajorIdxToCmbIdx(ByVal MajorIdx As Byte) As Byte
-        Dim RefB As Byte = &HFF
+        Dim CmbIdx As Byte = &HFF
         Select Case MajorIdx
             Case 0  '拉斐尔
-                RefB = 0
+                CmbIdx = 0
             Case 1  '丽璐
-                RefB = 2
+                CmbIdx = 2
             Case 2  '赫德拉姆
-                RefB = 1
+                CmbIdx = 1
             Case 3  '李华梅
-                RefB = 3
+                CmbIdx = 3
             Case 13     '伍丁
-                RefB = 5
+                CmbIdx = 5
             Case 20     '杏太郎
-                RefB = 4
+                CmbIdx = 4
             Case 21     '蒂雅
-                RefB = 6
+                CmbIdx = 6
         End Select
-        Return RefB
+        Return CmbIdx
     End Function
     '添加一个海员，还应该添加一个道具，对于有个性的海员如法娣玛，杰拿斯，但是要求不出现游戏主角
     '比如拉斐尔，要解决这个问题，读存档文件中的海员总数确保存在自船处，再写入数据。
