@@ -134,8 +134,6 @@ Public Class Form1
         ' spaces make it read exactly the 16-character header.
         Dim StrHead As String = "                "
         Dim IntHead As Short = &H7FFF
-        Dim BytMajorNo As Byte = 0
-        Dim BytLevel As Byte = 0
 
         If TxtFileName.Text = "" Then
             MsgBox("存档文件名不能为空！")
