@@ -467,19 +467,16 @@ Public Class Form1
         Dim ShipTBL2() As Byte = {&H5, &H1, &HFF}
         If FileName <> "" Then
             FileOpen(FileNo, FileName, OpenMode.Binary, OpenAccess.Default, OpenShare.Default)
-            ' &H5ECD is 24269, i.e. MainShipAdd + 1, so these 5 bytes start at the flagship
-            ' record. &H5EF2 is 24306, i.e. CabinAdd + 31 + 1, the bytes directly after the 31
-            ' cabin bytes.
-            FilePut(FileNo, ShipTBL1, &H5ECD)    '修复使用修改过的船移动到其他地点时出现的错乱
-            FilePut(FileNo, ShipTBL2, &H5EF2)
+            ' ShipTBL1 starts the flagship record, and ShipTBL2 follows the 31 cabin bytes.
+            FilePut(FileNo, ShipTBL1, MainShipAdd + 1)    '修复使用修改过的船移动到其他地点时出现的错乱
+            FilePut(FileNo, ShipTBL2, CabinAdd + Cabin.Length + 1)
             For Idx = 0 To 30
                 ' Cabin is Byte, so only the upper bound can apply: any value above 24 is saved as
                 ' 24.
                 If Cabin(Idx) < 0 Or Cabin(Idx) > 24 Then
                     Cabin(Idx) = 24
                 End If
-                ' 24275 + Idx is CabinAdd + 1 + Idx, the same range InitCabin reads.
-                FilePut(FileNo, Cabin(Idx), 24275 + Idx)
+                FilePut(FileNo, Cabin(Idx), CabinAdd + 1 + Idx)
             Next Idx
             FileClose(FileNo)
         Else
